@@ -1,0 +1,3 @@
+Public Class activationhelper
+
+End Class
