@@ -11,6 +11,15 @@ Public MustInherit Class FormsTest
         Main.Show()
     End Sub
 
+    ' Lets the window's events run until the condition holds, for ten seconds at most.
+    Protected Shared Sub WaitFor(ByVal condition As Func(Of Boolean))
+        Dim deadline = Date.Now.AddSeconds(10)
+        Do Until condition() OrElse Date.Now > deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+    End Sub
+
     ' Answers the next message box from a timer while the code under test waits on it,
     ' and gives back the text it showed.
     Protected Function AnswerMessageBox(ByVal action As Action, ByVal answer As DialogResult) As String
