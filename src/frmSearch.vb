@@ -6,6 +6,12 @@ Public Class frmSearch
     Private Sub btnFindNext_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFindNext.Click
 
         Try
+            ' Keeps the start index within 0..TextLength before the search. IndexOf throws if the
+            ' start is past the end, which can happen once the document has been shortened since
+            ' the last find.
+            If cursorPosition > Frmmain.RtbDoc.TextLength Then
+                cursorPosition = Frmmain.RtbDoc.TextLength
+            End If
             Dim i As Integer = Frmmain.RtbDoc.Text.IndexOf(txtFind.Text, cursorPosition, strCompare)
 
             If i <> -1 Then
@@ -24,11 +30,6 @@ Public Class frmSearch
                     ' match, the prompt appears again.
                     btnFindNext.PerformClick()
                 End If
-            End If
-            ' Keeps the start index within 0..TextLength. IndexOf throws if the start is past the
-            ' end, which can happen once the document has been shortened since the last find.
-            If cursorPosition > Frmmain.RtbDoc.TextLength Then
-                cursorPosition = Frmmain.RtbDoc.TextLength
             End If
         Catch ex As Exception
             MessageBox.Show(ex.Message, ex.Source, MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -60,6 +61,7 @@ Public Class frmSearch
                 Frmmain.RtbDoc.Select(i, txtFind.TextLength)
                 Frmmain.RtbDoc.ScrollToCaret()
                 Frmmain.RtbDoc.SelectedText = txtReplace.Text
+                count = count + 1
             Else
 
                 If count = 0 Then
@@ -69,7 +71,6 @@ Public Class frmSearch
 
                 End If
             End If
-            count = count + 1
             Me.Text = "Find/Search and Replace - Replaced: " + count.ToString + " occurances"
         Loop While ((i >= 0) AndAlso (Not cancel))
 
@@ -151,8 +152,8 @@ Public Class frmSearch
     Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.Checked = True Then
             txtReplace.Enabled = True
-            btnReplace.Enabled = True
-            btnReplaceAll.Enabled = True
+            btnReplace.Enabled = Not String.IsNullOrEmpty(txtFind.Text)
+            btnReplaceAll.Enabled = Not String.IsNullOrEmpty(txtFind.Text)
         Else
             txtReplace.Enabled = False
             btnReplace.Enabled = False
