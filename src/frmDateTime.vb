@@ -17,7 +17,7 @@ Public Class frmDateTime
         If chkCloseSelect.Checked Then
             Me.Close()
         End If
-        Me.btnSelect.Visible = False
+        Me.btnSelect.Enabled = False
     End Sub
 
     Private Sub btnCancel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btnCancel.Click
