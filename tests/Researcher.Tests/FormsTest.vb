@@ -20,16 +20,15 @@ Public MustInherit Class FormsTest
         Loop
     End Sub
 
-    ' Answers the next message box from a timer while the code under test waits on it,
-    ' and gives back the text it showed.
+    ' Answers each message box from a timer while the code under test waits on it,
+    ' and gives back the text that the first one showed.
     Protected Function AnswerMessageBox(ByVal action As Action, ByVal answer As DialogResult) As String
         Dim seen As String = Nothing
         Dim timer As New Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms
                                        If f.GetType().Name = "MessageBoxForm" Then
-                                           timer.Stop()
-                                           seen = MessageText(f)
+                                           If seen Is Nothing Then seen = MessageText(f)
                                            f.DialogResult = answer
                                            Exit For
                                        End If
