@@ -12,7 +12,7 @@ Public Class ResearcherWindowTests
 
     <Fact>
     Public Sub GoShowsThePageAndTheArrowCopiesTheSelectionIntoTheNotes()
-        Dim page = IO.Path.Combine(IO.Path.GetTempPath(), "window-test-page.html")
+        Dim page = IO.Path.GetTempFileName()
         IO.File.WriteAllText(page, "<html><body>Some source text</body></html>")
         Dim window = OpenAndGo(New Uri(page).AbsoluteUri)
         Assert.Equal("<html><body>Some source text</body></html>", window.RichTextBox1.Text)
