@@ -31,8 +31,8 @@ Partial Class frmSearch
         Me.Label2 = New System.Windows.Forms.Label()
         Me.chkMatchCase = New System.Windows.Forms.CheckBox()
         Me.tt = New System.Windows.Forms.ToolTip(Me.components)
-        Me.CheckBox1 = New System.Windows.Forms.CheckBox()
-        Me.chkEnable = New System.Windows.Forms.CheckBox()
+        Me.chkEnableReplace = New System.Windows.Forms.CheckBox()
+        Me.chkEnableAutoComplete = New System.Windows.Forms.CheckBox()
         Me.SuspendLayout()
         '
         'btnFindNext
@@ -123,37 +123,37 @@ Partial Class frmSearch
                 "ing. Uncheck if you don't care if the text is upper or lower case.")
         Me.chkMatchCase.UseVisualStyleBackColor = True
         '
-        'CheckBox1
+        'chkEnableReplace
         '
-        Me.CheckBox1.AutoSize = True
-        Me.CheckBox1.Location = New System.Drawing.Point(112, 99)
-        Me.CheckBox1.Name = "CheckBox1"
-        Me.CheckBox1.Size = New System.Drawing.Size(102, 17)
-        Me.CheckBox1.TabIndex = 10
-        Me.CheckBox1.Text = "Enable Replace"
-        Me.tt.SetToolTip(Me.CheckBox1, "Enable or disable SystemWide Autocomplete. This feature may only be useful if you" & _
+        Me.chkEnableReplace.AutoSize = True
+        Me.chkEnableReplace.Location = New System.Drawing.Point(112, 99)
+        Me.chkEnableReplace.Name = "chkEnableReplace"
+        Me.chkEnableReplace.Size = New System.Drawing.Size(102, 17)
+        Me.chkEnableReplace.TabIndex = 10
+        Me.chkEnableReplace.Text = "Enable Replace"
+        Me.tt.SetToolTip(Me.chkEnableReplace, "Enable or disable SystemWide Autocomplete. This feature may only be useful if you" & _
                 " need to search/replace urls and the like.")
-        Me.CheckBox1.UseVisualStyleBackColor = True
+        Me.chkEnableReplace.UseVisualStyleBackColor = True
         '
-        'chkEnable
+        'chkEnableAutoComplete
         '
-        Me.chkEnable.AutoSize = True
-        Me.chkEnable.Location = New System.Drawing.Point(112, 76)
-        Me.chkEnable.Name = "chkEnable"
-        Me.chkEnable.Size = New System.Drawing.Size(128, 17)
-        Me.chkEnable.TabIndex = 9
-        Me.chkEnable.Text = "Enable AutoComplete"
-        Me.tt.SetToolTip(Me.chkEnable, "Enable or disable SystemWide Autocomplete. This feature may only be useful if you" & _
+        Me.chkEnableAutoComplete.AutoSize = True
+        Me.chkEnableAutoComplete.Location = New System.Drawing.Point(112, 76)
+        Me.chkEnableAutoComplete.Name = "chkEnableAutoComplete"
+        Me.chkEnableAutoComplete.Size = New System.Drawing.Size(128, 17)
+        Me.chkEnableAutoComplete.TabIndex = 9
+        Me.chkEnableAutoComplete.Text = "Enable AutoComplete"
+        Me.tt.SetToolTip(Me.chkEnableAutoComplete, "Enable or disable SystemWide Autocomplete. This feature may only be useful if you" & _
                 " need to search/replace urls and the like.")
-        Me.chkEnable.UseVisualStyleBackColor = True
+        Me.chkEnableAutoComplete.UseVisualStyleBackColor = True
         '
         'frmSearch
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(345, 128)
-        Me.Controls.Add(Me.CheckBox1)
-        Me.Controls.Add(Me.chkEnable)
+        Me.Controls.Add(Me.chkEnableReplace)
+        Me.Controls.Add(Me.chkEnableAutoComplete)
         Me.Controls.Add(Me.chkMatchCase)
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.Label1)
@@ -187,6 +187,6 @@ Partial Class frmSearch
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents chkMatchCase As System.Windows.Forms.CheckBox
     Friend WithEvents tt As System.Windows.Forms.ToolTip
-    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
-    Friend WithEvents chkEnable As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEnableReplace As System.Windows.Forms.CheckBox
+    Friend WithEvents chkEnableAutoComplete As System.Windows.Forms.CheckBox
 End Class

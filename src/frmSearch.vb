@@ -93,7 +93,7 @@ Public Class frmSearch
         End If
         ' Overrides the field's initial ordinal comparison until Match Case is toggled.
         strCompare = StringComparison.CurrentCultureIgnoreCase
-        ' Replace stays off until CheckBox1 is checked.
+        ' Replace stays off until chkEnableReplace is checked.
         txtReplace.Enabled = False
         btnReplace.Enabled = False
         btnReplaceAll.Enabled = False
@@ -127,8 +127,8 @@ Public Class frmSearch
         End If
     End Sub
 
-    Private Sub chkEnable_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkEnable.CheckedChanged
-        If chkEnable.Checked Then
+    Private Sub chkEnableAutoComplete_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkEnableAutoComplete.CheckedChanged
+        If chkEnableAutoComplete.Checked Then
             txtFind.AutoCompleteSource = AutoCompleteSource.AllSystemSources
             txtFind.AutoCompleteMode = AutoCompleteMode.Suggest
             txtReplace.AutoCompleteSource = AutoCompleteSource.AllSystemSources
@@ -149,8 +149,8 @@ Public Class frmSearch
         End If
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox1.CheckedChanged
-        If CheckBox1.Checked = True Then
+    Private Sub chkEnableReplace_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkEnableReplace.CheckedChanged
+        If chkEnableReplace.Checked = True Then
             txtReplace.Enabled = True
             btnReplace.Enabled = Not String.IsNullOrEmpty(txtFind.Text)
             btnReplaceAll.Enabled = Not String.IsNullOrEmpty(txtFind.Text)

@@ -19,7 +19,7 @@ Public Class FindReplaceTests
         search.btnFindNext.PerformClick()
         Assert.Equal(9, Main.RtbDoc.SelectionStart)
 
-        search.CheckBox1.Checked = True
+        search.chkEnableReplace.Checked = True
         search.txtReplace.Text = "dog"
         search.btnReplace.PerformClick()
         Assert.Equal("a cat, a dog, a cat", Main.RtbDoc.Text)
@@ -28,7 +28,7 @@ Public Class FindReplaceTests
     <Fact>
     Public Sub ReplaceAllReplacesEveryMatchAndReportsTheNumberReplaced()
         Dim search = OpenSearch("a cat and a Cat", 2, 3)
-        search.CheckBox1.Checked = True
+        search.chkEnableReplace.Checked = True
         search.txtReplace.Text = "dog"
 
         Dim message = AnswerMessageBox(Sub() search.btnReplaceAll.PerformClick(), DialogResult.OK)
@@ -42,7 +42,7 @@ Public Class FindReplaceTests
     Public Sub ReplaceAllWithNoMatchSaysNoneWasFound()
         Dim search = OpenSearch("a dog", 0, 0)
         search.txtFind.Text = "cat"
-        search.CheckBox1.Checked = True
+        search.chkEnableReplace.Checked = True
         search.txtReplace.Text = "bird"
 
         Dim message = AnswerMessageBox(Sub() search.btnReplaceAll.PerformClick(), DialogResult.OK)
@@ -91,7 +91,7 @@ Public Class FindReplaceTests
     Public Sub EnableReplaceLeavesReplaceOffWhileFindIsEmpty()
         Dim search = OpenSearch("a cat", 0, 0)
 
-        search.CheckBox1.Checked = True
+        search.chkEnableReplace.Checked = True
 
         Assert.True(search.txtReplace.Enabled)
         Assert.False(search.btnReplace.Enabled)
