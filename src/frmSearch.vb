@@ -22,7 +22,7 @@ Public Class frmSearch
                 ' are found too: "aa" in "aaa" matches at 0, then at 1.
                 cursorPosition = Frmmain.RtbDoc.SelectionStart + 1
             Else
-                DialogResult = MessageBox.Show("Search cannot find: " & ChrW(34) & txtFind.Text & ChrW(34) & " - Do you want to start the search from the beginning?", " Text not found", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
+                DialogResult = MessageBox.Show("Search cannot find: " & ControlChars.Quote & txtFind.Text & ControlChars.Quote & " - Do you want to start the search from the beginning?", " Text not found", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
                 If DialogResult = Windows.Forms.DialogResult.Yes Then
                     cursorPosition = 0
                     Frmmain.RtbDoc.SelectionStart = 0
